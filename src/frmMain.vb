@@ -41,7 +41,7 @@ Public Class frmMain
 
 #End Region
 
-#Region "理自用関数"
+#Region "自作関数"
 
     '１桁の16進数を２桁にする
     Private Function ZHex(ByVal Value As Byte) As String
